@@ -1,0 +1,87 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frm_customer_elrivex
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lbl_customer = New System.Windows.Forms.Label()
+        Me.grd_customer = New System.Windows.Forms.DataGridView()
+        Me.Button1 = New System.Windows.Forms.Button()
+        CType(Me.grd_customer, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'lbl_customer
+        '
+        Me.lbl_customer.AutoSize = True
+        Me.lbl_customer.BackColor = System.Drawing.Color.RoyalBlue
+        Me.lbl_customer.Font = New System.Drawing.Font("Lucida Calligraphy", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_customer.ForeColor = System.Drawing.SystemColors.ButtonFace
+        Me.lbl_customer.Location = New System.Drawing.Point(231, 63)
+        Me.lbl_customer.Name = "lbl_customer"
+        Me.lbl_customer.Size = New System.Drawing.Size(277, 36)
+        Me.lbl_customer.TabIndex = 0
+        Me.lbl_customer.Text = "CUSTOMER LIST"
+        '
+        'grd_customer
+        '
+        Me.grd_customer.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.grd_customer.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
+        Me.grd_customer.BackgroundColor = System.Drawing.SystemColors.ControlLightLight
+        Me.grd_customer.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.grd_customer.Location = New System.Drawing.Point(66, 132)
+        Me.grd_customer.Name = "grd_customer"
+        Me.grd_customer.Size = New System.Drawing.Size(590, 114)
+        Me.grd_customer.TabIndex = 1
+        '
+        'Button1
+        '
+        Me.Button1.BackColor = System.Drawing.Color.SteelBlue
+        Me.Button1.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Button1.Location = New System.Drawing.Point(592, 333)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(94, 32)
+        Me.Button1.TabIndex = 10
+        Me.Button1.Text = "MAIN MENU"
+        Me.Button1.UseVisualStyleBackColor = False
+        '
+        'frm_customer_elrivex
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.Thistle
+        Me.BackgroundImage = Global.EmpireDiningShop_ELRIVEX.My.Resources.Resources.luxury_background_with_golden_abstract_shapes_23_2148258291
+        Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.ClientSize = New System.Drawing.Size(715, 395)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.grd_customer)
+        Me.Controls.Add(Me.lbl_customer)
+        Me.Name = "frm_customer_elrivex"
+        Me.Text = "frm_customer_elrivex"
+        CType(Me.grd_customer, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents lbl_customer As Label
+    Friend WithEvents grd_customer As DataGridView
+    Friend WithEvents Button1 As Button
+End Class

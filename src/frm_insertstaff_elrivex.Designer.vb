@@ -1,0 +1,172 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class frm_insertstaff_elrivex
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.grd_staff = New System.Windows.Forms.DataGridView()
+        Me.lbl_id = New System.Windows.Forms.Label()
+        Me.txt_id = New System.Windows.Forms.TextBox()
+        Me.txt_name = New System.Windows.Forms.TextBox()
+        Me.txt_hp = New System.Windows.Forms.TextBox()
+        Me.lbl_name = New System.Windows.Forms.Label()
+        Me.lbl_hp = New System.Windows.Forms.Label()
+        Me.btn_insert = New System.Windows.Forms.Button()
+        Me.lbl_staff = New System.Windows.Forms.Label()
+        Me.Button1 = New System.Windows.Forms.Button()
+        CType(Me.grd_staff, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'grd_staff
+        '
+        Me.grd_staff.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.grd_staff.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
+        Me.grd_staff.BackgroundColor = System.Drawing.SystemColors.ControlLightLight
+        Me.grd_staff.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.grd_staff.Location = New System.Drawing.Point(83, 86)
+        Me.grd_staff.Name = "grd_staff"
+        Me.grd_staff.Size = New System.Drawing.Size(429, 140)
+        Me.grd_staff.TabIndex = 0
+        '
+        'lbl_id
+        '
+        Me.lbl_id.AutoSize = True
+        Me.lbl_id.BackColor = System.Drawing.Color.Transparent
+        Me.lbl_id.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.lbl_id.Location = New System.Drawing.Point(94, 249)
+        Me.lbl_id.Name = "lbl_id"
+        Me.lbl_id.Size = New System.Drawing.Size(54, 13)
+        Me.lbl_id.TabIndex = 1
+        Me.lbl_id.Text = "STAFF ID"
+        '
+        'txt_id
+        '
+        Me.txt_id.Location = New System.Drawing.Point(94, 265)
+        Me.txt_id.Name = "txt_id"
+        Me.txt_id.Size = New System.Drawing.Size(94, 20)
+        Me.txt_id.TabIndex = 2
+        '
+        'txt_name
+        '
+        Me.txt_name.Location = New System.Drawing.Point(243, 265)
+        Me.txt_name.Name = "txt_name"
+        Me.txt_name.Size = New System.Drawing.Size(92, 20)
+        Me.txt_name.TabIndex = 3
+        '
+        'txt_hp
+        '
+        Me.txt_hp.Location = New System.Drawing.Point(384, 265)
+        Me.txt_hp.Name = "txt_hp"
+        Me.txt_hp.Size = New System.Drawing.Size(92, 20)
+        Me.txt_hp.TabIndex = 4
+        '
+        'lbl_name
+        '
+        Me.lbl_name.AutoSize = True
+        Me.lbl_name.BackColor = System.Drawing.Color.Transparent
+        Me.lbl_name.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.lbl_name.Location = New System.Drawing.Point(240, 249)
+        Me.lbl_name.Name = "lbl_name"
+        Me.lbl_name.Size = New System.Drawing.Size(38, 13)
+        Me.lbl_name.TabIndex = 5
+        Me.lbl_name.Text = "NAME"
+        '
+        'lbl_hp
+        '
+        Me.lbl_hp.AutoSize = True
+        Me.lbl_hp.BackColor = System.Drawing.Color.Transparent
+        Me.lbl_hp.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.lbl_hp.Location = New System.Drawing.Point(381, 249)
+        Me.lbl_hp.Name = "lbl_hp"
+        Me.lbl_hp.Size = New System.Drawing.Size(95, 13)
+        Me.lbl_hp.TabIndex = 6
+        Me.lbl_hp.Text = "PHONE NUMBER"
+        '
+        'btn_insert
+        '
+        Me.btn_insert.BackColor = System.Drawing.Color.SteelBlue
+        Me.btn_insert.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.btn_insert.Location = New System.Drawing.Point(475, 323)
+        Me.btn_insert.Name = "btn_insert"
+        Me.btn_insert.Size = New System.Drawing.Size(94, 32)
+        Me.btn_insert.TabIndex = 7
+        Me.btn_insert.Text = "INSERT"
+        Me.btn_insert.UseVisualStyleBackColor = False
+        '
+        'lbl_staff
+        '
+        Me.lbl_staff.AutoSize = True
+        Me.lbl_staff.BackColor = System.Drawing.Color.RoyalBlue
+        Me.lbl_staff.Font = New System.Drawing.Font("Lucida Calligraphy", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_staff.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.lbl_staff.Location = New System.Drawing.Point(176, 29)
+        Me.lbl_staff.Name = "lbl_staff"
+        Me.lbl_staff.Size = New System.Drawing.Size(258, 36)
+        Me.lbl_staff.TabIndex = 8
+        Me.lbl_staff.Text = "INSERT STAFF"
+        '
+        'Button1
+        '
+        Me.Button1.BackColor = System.Drawing.Color.SteelBlue
+        Me.Button1.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Button1.Location = New System.Drawing.Point(363, 323)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(94, 32)
+        Me.Button1.TabIndex = 9
+        Me.Button1.Text = "MAIN MENU"
+        Me.Button1.UseVisualStyleBackColor = False
+        '
+        'frm_insertstaff_elrivex
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackgroundImage = My.Resources.Resources.luxury_background_with_golden_abstract_shapes_23_2148258291
+        Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.ClientSize = New System.Drawing.Size(591, 384)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.lbl_staff)
+        Me.Controls.Add(Me.btn_insert)
+        Me.Controls.Add(Me.lbl_hp)
+        Me.Controls.Add(Me.lbl_name)
+        Me.Controls.Add(Me.txt_hp)
+        Me.Controls.Add(Me.txt_name)
+        Me.Controls.Add(Me.txt_id)
+        Me.Controls.Add(Me.lbl_id)
+        Me.Controls.Add(Me.grd_staff)
+        Me.Name = "frm_insertstaff_elrivex"
+        Me.Text = "frm_insertstaff_elrivex"
+        CType(Me.grd_staff, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents grd_staff As DataGridView
+    Friend WithEvents lbl_id As Label
+    Friend WithEvents txt_id As TextBox
+    Friend WithEvents txt_name As TextBox
+    Friend WithEvents txt_hp As TextBox
+    Friend WithEvents lbl_name As Label
+    Friend WithEvents lbl_hp As Label
+    Friend WithEvents btn_insert As Button
+    Friend WithEvents lbl_staff As Label
+    Friend WithEvents Button1 As Button
+End Class
