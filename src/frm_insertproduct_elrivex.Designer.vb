@@ -52,7 +52,7 @@ Partial Class frm_insertproduct_elrivex
         '
         'grd_product
         '
-        Me.grd_product.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.grd_product.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.grd_product.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
         Me.grd_product.BackgroundColor = System.Drawing.SystemColors.ControlLightLight
         Me.grd_product.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.Raised

@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 
 Public Class frm_insertproduct_elrivex
 
-    Dim defaultpicture As String = Application.StartupPath + "\pictures\nophoto.jpg"
+    Dim defaultpicture As String = Application.StartupPath + "/pictures/nophoto.jpg"
 
     Private Sub frm_insertproduct_elrivex_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         grd_product.DataSource = run_sql_query("SELECT * FROM TBL_PRODUCT_ELRIVEX  ORDER BY FLD_PRODUCT_ID")

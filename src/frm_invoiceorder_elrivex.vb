@@ -12,8 +12,8 @@ Public Class frm_invoiceorder_elrivex
         Dim dt_id As New DataTable
         Dim da_id As New OleDbDataAdapter(sql_id, dataconn)
         da_id.Fill(dt_id)
-        cmb_id.DataSource = dt_id
         cmb_id.DisplayMember = "FLD_ORDER_ID"
+        cmb_id.DataSource = dt_id
 
         refresh_text(cmb_id.Text)
         refresh_grid()

@@ -11,7 +11,7 @@ Public Class frm_mainmenu_elrivex
     Private Sub btn_order_Click(sender As Object, e As EventArgs) Handles btn_order.Click
         ' My.Forms returns one shared instance per form. The menu is only hidden, not closed, so
         ' other screens can show this same instance again.
-        My.Forms.frm_order_elrivex.Show()
+        My.Forms.frm_makeorder1_elrivex.Show()
         Me.Hide()
     End Sub
 

@@ -34,7 +34,7 @@ Public Class frm_makeorder1_elrivex
 
                 Dim mystring As String
                 mystring = "INSERT INTO TBL_ORDERDETAILS_ELRIVEX " &
-                  "(FLD_ORDER_ID,FLD_PRODUCT_ID,FLD_ORDER_QUANTITY,FLD_PRICE) " &
+                  "(FLD_ORDER_ID,FLD_PRODUCT_ID,FLD_QUANTITY,FLD_PRICE) " &
                   "values (?, ?, ?, ?)"
 
                 'EXECUTING MY SQL STATEMENT
@@ -138,8 +138,8 @@ Public Class frm_makeorder1_elrivex
         myDA.Fill(mydatatable)
 
         'FILL UP LISTBOX lst_product
-        lst_product.DataSource = mydatatable
         lst_product.DisplayMember = "FLD_PRODUCT_ID"
+        lst_product.DataSource = mydatatable
         'END OF CODE
 
         refresh_text(lst_product.Text)   ' REFRESH USER INPUT ON THE COUNTER
@@ -196,12 +196,12 @@ Public Class frm_makeorder1_elrivex
 
         'DISPLAYING RECORDS
         grd_customer.DataSource = mydatatable
-        ' Assumes the customer table's first four columns are id, name, phone and address, since
-        ' SELECT * keeps the table's column order.
+        ' The customer table's four columns are id, name, gender and phone, since SELECT * keeps
+        ' the table's column order.
         grd_customer.Columns(0).HeaderText = "ID"              ' RENAME HEADER COLUMN
         grd_customer.Columns(1).HeaderText = "NAME"            ' RENAME HEADER COLUMN
-        grd_customer.Columns(2).HeaderText = "PHONE NO"        ' RENAME HEADER COLUMN
-        grd_customer.Columns(3).HeaderText = "ADDRESS"         ' RENAME HEADER COLUMN
+        grd_customer.Columns(2).HeaderText = "GENDER"          ' RENAME HEADER COLUMN
+        grd_customer.Columns(3).HeaderText = "PHONE NO"        ' RENAME HEADER COLUMN
     End Sub
 
     Private Sub get_current_code()

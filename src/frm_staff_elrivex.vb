@@ -1,0 +1,12 @@
+Public Class frm_staff_elrivex
+
+    Private Sub frm_staff_elrivex_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        '   DISPLAY ALL STAFF IN DATAGRID, ORDERED BY STAFF ID
+        grd_staff.DataSource = run_sql_query("SELECT * FROM TBL_STAFF_ELRIVEX ORDER BY FLD_STAFF_ID")
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        frm_mainmenu_elrivex.Show()
+        Me.Hide()
+    End Sub
+End Class

@@ -1,0 +1,95 @@
+Imports EmpireDiningShop_ELRIVEX
+
+Public Class OrderTests
+    Private Shared Function OpenOrder() As frm_makeorder1_elrivex
+        Ui.Menu().btn_order.PerformClick()
+        Return Ui.Shown(Of frm_makeorder1_elrivex)()
+    End Function
+
+    Private Shared Sub AddToCart(screen As frm_makeorder1_elrivex, product As Integer, quantity As Integer)
+        Ui.ClickItem(screen.lst_product, product)
+        screen.numeric_quantity.Value = quantity
+        screen.btn_addcart.PerformClick()
+    End Sub
+
+    <Fact>
+    Sub OrderSavesTheHeaderAndEveryLineThenMovesToTheNextId()
+        Ui.Run(Sub()
+                   Ui.Photo("pictures/P102.jpg", 12)
+                   Dim screen = OpenOrder()
+                   Assert.Equal("H001", screen.txt_orderid.Text)
+                   Assert.Equal("Teak Dining Table", screen.txt_product.Text)
+                   Assert.Equal({"ID", "NAME", "GENDER", "PHONE NO"}, screen.grd_customer.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))
+                   Ui.ClickCell(screen.grd_customer, 0, 1, onContent:=True)
+                   Assert.Equal("Daniel Lim", screen.txt_name.Text)
+                   screen.cmb_staff.SelectedIndex = 1
+                   screen.btn_neworder.PerformClick()
+                   Assert.Equal({"H001", "C002", "S002", screen.txt_orderdate.Text}, Ui.Query("SELECT * FROM TBL_ORDER_ELRIVEX").Rows(0).ItemArray)
+
+                   ' A PRODUCT WITH A PHOTO SHOWS IT; ONE WITHOUT SHOWS THE PLACEHOLDER.
+                   Ui.ClickItem(screen.lst_product, 1)
+                   Assert.Equal({"P102", "320.5", "Royal Seats"}, {screen.txt_id.Text, screen.txt_price.Text, screen.txt_company.Text})
+                   Assert.Equal(12, screen.pic_product.BackgroundImage.Width)
+                   screen.numeric_quantity.Value = 2
+                   Assert.Equal("641", screen.tb_total.Text)
+                   screen.btn_addcart.PerformClick()
+                   Assert.Equal("RM 641", screen.lbl_total.Text)
+                   AddToCart(screen, 0, 1)
+                   Assert.Equal(64, screen.pic_product.BackgroundImage.Width)
+                   Assert.Equal("RM 1891", screen.lbl_total.Text)
+                   AddToCart(screen, 2, 1)
+                   Assert.Equal("RM 3991", screen.lbl_total.Text)
+                   screen.grd_orderlist.CurrentCell = screen.grd_orderlist(0, 1)
+                   Ui.Reply("Yes")
+                   screen.btn_remove.PerformClick()
+                   Assert.Equal("RM 2741", screen.lbl_total.Text)
+
+                   screen.btn_confirm.PerformClick()
+                   Assert.Equal("Transaction successful!", Ui.Said.Last())
+                   Dim lines = Ui.Query("SELECT * FROM TBL_ORDERDETAILS_ELRIVEX ORDER BY FLD_PRODUCT_ID")
+                   Assert.Equal({"H001", "P102", "2", "641"}, lines.Rows(0).ItemArray.Select(Function(v) CStr(v)))
+                   Assert.Equal({"H001", "P103", "1", "2100"}, lines.Rows(1).ItemArray.Select(Function(v) CStr(v)))
+                   Assert.Equal(2, lines.Rows.Count)
+                   Assert.Equal("H002", screen.txt_orderid.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub AFailingLineRollsBackEveryLineOfTheConfirm()
+        Ui.Run(Sub()
+                   Dim screen = OpenOrder()
+                   screen.btn_neworder.PerformClick()
+                   AddToCart(screen, 0, 1)
+                   AddToCart(screen, 1, 3)
+                   ' THE CART GRID CAN BE EDITED, AND THE DATABASE REFUSES A QUANTITY THAT IS NOT A NUMBER.
+                   screen.grd_orderlist(2, 1).Value = "three"
+                   screen.btn_confirm.PerformClick()
+                   Assert.StartsWith("Problem with transaction:", Ui.Said.Last())
+                   Assert.Equal(0, Ui.Query("SELECT * FROM TBL_ORDERDETAILS_ELRIVEX").Rows.Count)
+                   Assert.True(screen.btn_neworder.Enabled)
+                   Assert.Equal("H002", screen.txt_orderid.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub InvoiceShowsThePickedOrder()
+        Ui.Run(Sub()
+                   run_sql_command("INSERT INTO TBL_ORDER_ELRIVEX VALUES ('H001', 'C001', 'S001', '1/12/2026')")
+                   run_sql_command("INSERT INTO TBL_ORDER_ELRIVEX VALUES ('H002', 'C003', 'S002', '2/12/2026')")
+                   run_sql_command("INSERT INTO TBL_ORDERDETAILS_ELRIVEX VALUES ('H001', 'P101', 1, 1250)")
+                   run_sql_command("INSERT INTO TBL_ORDERDETAILS_ELRIVEX VALUES ('H002', 'P102', 2, 641)")
+                   run_sql_command("INSERT INTO TBL_ORDERDETAILS_ELRIVEX VALUES ('H002', 'P103', 1, 2100)")
+                   OpenOrder().btn_invoice.PerformClick()
+                   Dim invoice = Ui.Shown(Of frm_invoiceorder_elrivex)()
+                   Assert.Equal("H001", invoice.lbl_id.Text)
+                   Assert.Equal("C001", invoice.txt_custid.Text)
+                   Assert.Equal("RM 1250", invoice.lbl_total.Text)
+
+                   Ui.ClickItem(invoice.cmb_id, 1)
+                   Assert.Equal("H002", invoice.lbl_id.Text)
+                   Assert.Equal({"C003", "S002"}, {invoice.txt_custid.Text, invoice.txt_staff.Text})
+                   Assert.Equal({"P102", "P103"}, Ui.Column(invoice.grd_order, 1))
+                   Assert.Equal("RM 2741", invoice.lbl_total.Text)
+               End Sub)
+    End Sub
+End Class
