@@ -51,7 +51,7 @@ Public Class frm_invoiceorder_elrivex
     ''' Customer and staff fields refresh on mouse click only, not when the selection changes by
     ''' keyboard.
     ''' </summary>
-    Private Sub cmb_id_MouseClick(ByVal sender As Object, ByVal e As EventArgs) Handles cmb_id.MouseClick
+    Private Sub cmb_id_MouseClick(ByVal sender As Object, ByVal e As EventArgs) Handles cmb_id.Click
         refresh_text(cmb_id.Text)
     End Sub
 

@@ -112,10 +112,11 @@ Friend Module Ui
         Raise(grid, If(onContent, "OnCellContentClick", "OnCellClick"), New DataGridViewCellEventArgs(column, row))
     End Sub
 
-    ''' <summary>Picks a list's item with the mouse.</summary>
+    ''' <summary>Picks a list's item with the mouse: under Mono a click raises Click, and MouseClick on a ListBox only.</summary>
     Sub ClickItem(list As ListControl, index As Integer)
         list.SelectedIndex = index
-        Raise(list, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+        Raise(list, "OnClick", EventArgs.Empty)
+        If TypeOf list Is ListBox Then Raise(list, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
     End Sub
 
     Private Sub Raise(target As Control, handler As String, e As EventArgs)
