@@ -17,8 +17,9 @@ Public Class frm_insertproduct_elrivex
     Private Function generate_matric() As String
         Dim lastid, newid As String
 
-        lastid = run_sql_query("SELECT MAX(FLD_PRODUCT_ID) AS LASTID FROM TBL_PRODUCT_ELRIVEX").Rows(0).Item("LASTID")
-        MsgBox(lastid)
+        Dim maxid As Object = run_sql_query("SELECT MAX(FLD_PRODUCT_ID) AS LASTID FROM TBL_PRODUCT_ELRIVEX").Rows(0).Item("LASTID")
+        ' An empty table has no highest ID, so the first one proposed is P101.
+        lastid = If(IsDBNull(maxid), "P100", maxid)
         ' Mid drops the leading letter and + turns the remaining digits into a number, so "P105"
         ' becomes "P106"; leading zeros are lost, so "P009" becomes "P10".
         newid = "P" & Mid(lastid, 2) + 1
@@ -78,6 +79,7 @@ Public Class frm_insertproduct_elrivex
             txt_stock.Text = ""
             txt_warranty.Text = ""
             txt_picture.Text = defaultpicture
+            pic_product.BackgroundImage?.Dispose()
             pic_product.BackgroundImage = Image.FromFile(defaultpicture)
 
             refresh_grid()
@@ -98,8 +100,12 @@ Public Class frm_insertproduct_elrivex
         OpenFileDialog1.InitialDirectory = currentdirectory
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.Filter = "JPG files (*.jpg)|*.jpg"
+        ' The picture copy and the database are found from the current directory, so the dialog
+        ' must not move it.
+        OpenFileDialog1.RestoreDirectory = True
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            pic_product.BackgroundImage?.Dispose()
             pic_product.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
             txt_picture.Text = OpenFileDialog1.FileName
         End If

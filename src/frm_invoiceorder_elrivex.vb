@@ -26,18 +26,18 @@ Public Class frm_invoiceorder_elrivex
         Dim da_ref As New OleDbDataAdapter(sql_ref, myconnection)
         da_ref.SelectCommand.Parameters.AddWithValue("?", orderId)
         da_ref.Fill(dt_ref)
-        ' Rows(0) throws when no order matches, such as an empty combo text.
+        ' No order matches in an empty table or for a typed ID that is not stored; the fields then
+        ' stay as they are.
+        If dt_ref.Rows.Count = 0 Then Exit Sub
         txt_custid.Text = dt_ref.Rows(0)("FLD_CUSTOMER_ID")
         txt_staff.Text = dt_ref.Rows(0)("FLD_STAFF_ID")
     End Sub
 
     Private Sub refresh_grid()
-        ' The % on both sides matches any order ID containing the chosen text, so "1" also lists
-        ' lines of "10" and "21".
-        Dim sql_sgrid As String = "SELECT FLD_ORDER_ID, FLD_PRODUCT_ID, FLD_QUANTITY, FLD_PRICE FROM TBL_ORDERDETAILS_ELRIVEX where FLD_ORDER_ID like ?"
+        Dim sql_sgrid As String = "SELECT FLD_ORDER_ID, FLD_PRODUCT_ID, FLD_QUANTITY, FLD_PRICE FROM TBL_ORDERDETAILS_ELRIVEX where FLD_ORDER_ID = ?"
         Dim dt_sgrid As New DataTable
         Dim da_grid As New OleDbDataAdapter(sql_sgrid, myconnection)
-        da_grid.SelectCommand.Parameters.AddWithValue("?", "%" & cmb_id.Text & "%")
+        da_grid.SelectCommand.Parameters.AddWithValue("?", cmb_id.Text)
         da_grid.Fill(dt_sgrid)
         grd_order.DataSource = dt_sgrid
         ' These indexes follow the column order of the SELECT above.
@@ -48,8 +48,8 @@ Public Class frm_invoiceorder_elrivex
     End Sub
 
     ''' <summary>
-    ''' Customer and staff fields refresh on mouse click only, not when the selection changes by
-    ''' keyboard.
+    ''' A click refreshes the customer and staff fields for the ID in the box; a change of selection,
+    ''' by mouse or keyboard, refreshes them below.
     ''' </summary>
     Private Sub cmb_id_MouseClick(ByVal sender As Object, ByVal e As EventArgs) Handles cmb_id.Click
         refresh_text(cmb_id.Text)
@@ -57,6 +57,7 @@ Public Class frm_invoiceorder_elrivex
 
     Private Sub cmb_id_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmb_id.SelectedIndexChanged
         refresh_grid()
+        refresh_text(cmb_id.Text)
         lbl_id.Text = cmb_id.Text
         refresh_price()
     End Sub

@@ -27,10 +27,9 @@ Public Class frm_makeorder1_elrivex
                 Dim order_id = CStr(grd_orderlist.Item(0, i).Value)
                 Dim product_id = CStr(grd_orderlist.Item(1, i).Value)
                 Dim quantity = CStr(grd_orderlist.Item(2, i).Value)
-                ' CInt rounds to the nearest whole number with halves going to even, so a line
-                ' total of 12.5 is saved as 12 and 13.5 as 14; a blank cell throws and rolls the
-                ' whole order back.
-                Dim price = CInt(grd_orderlist.Item(3, i).Value)
+                ' A line total of 12.5 is saved as 12.5; a blank cell throws and rolls the whole
+                ' order back.
+                Dim price = CDbl(grd_orderlist.Item(3, i).Value)
 
                 Dim mystring As String
                 mystring = "INSERT INTO TBL_ORDERDETAILS_ELRIVEX " &
@@ -157,10 +156,11 @@ Public Class frm_makeorder1_elrivex
 
         '  FILL DATATABLE WITH DATAADAPTER
         mydataadapater.Fill(mydatatable)
+        ' No product matches when the product table is empty; the fields then stay as they are.
+        If mydatatable.Rows.Count = 0 Then Exit Sub
 
         'MODIFY TEXT DISPLAY BASED ON RESULTS OBTAIN FROM SQL DATABASE
         txt_id.Text = mydatatable.Rows(0)("FLD_PRODUCT_ID")
-        ' Rows(0) throws if no product matches the id.
         txt_product.Text = mydatatable.Rows(0)("FLD_PRODUCT_NAME")
         txt_price.Text = mydatatable.Rows(0)("FLD_PRICE")
         txt_company.Text = mydatatable.Rows(0)("FLD_COMPANY")
@@ -170,6 +170,7 @@ Public Class frm_makeorder1_elrivex
         ' quantity 3 at 12.50 gives 37.5.
         tb_total.Text = num * CDbl(txt_price.Text)
 
+        pic_product.BackgroundImage?.Dispose()
         Try
             ' The relative path resolves against the current working directory; if nophoto.jpg is
             ' also missing, the exception leaves this method.
@@ -209,7 +210,7 @@ Public Class frm_makeorder1_elrivex
         Dim myrow = grd_customer.CurrentRow.Index
         current_code = grd_customer.Item(0, myrow).Value
         txt_idcust.Text = current_code
-        txt_name.Text = grd_customer.Item(1, myrow).Value
+        txt_name.Text = Convert.ToString(grd_customer.Item(1, myrow).Value)
     End Sub
 
     Private Sub refresh_staff()
@@ -228,14 +229,16 @@ Public Class frm_makeorder1_elrivex
 
         ' AUTO-INCREMENT ORDER ID
         Dim mystring As String
-        ' The next order id is the order count plus one, written as "H" and three digits: 41
-        ' orders give "H042", 999 give "H1000". If any order row is deleted the count drops and an
-        ' id already in use comes back.
-        mystring = "SELECT COUNT (FLD_ORDER_ID) As count_id FROM TBL_ORDER_ELRIVEX"
+        ' The next order id is one above the highest number among the stored ids, written as "H"
+        ' and three digits: "H041" gives "H042", "H999" gives "H1000". A deleted order's id does not
+        ' come back while a higher one is stored.
+        mystring = "SELECT FLD_ORDER_ID FROM TBL_ORDER_ELRIVEX"
         Dim mydatatable As New DataTable
         Dim myDA As New OleDbDataAdapter(mystring, myconnection)
         myDA.Fill(mydatatable)
-        counter_quantity = counter_quantity + mydatatable.Rows(0)("count_id")
+        For Each row As DataRow In mydatatable.Rows
+            counter_quantity = Math.Max(counter_quantity, Val(Mid(row("FLD_ORDER_ID"), 2)) + 1)
+        Next
         txt_orderid.Text = "H" & (counter_quantity.ToString("000"))
     End Sub
 
@@ -266,9 +269,12 @@ Public Class frm_makeorder1_elrivex
             mytransaction.Rollback()        ' ROLL BACK TRANSATION IF ERROR
             myconnection2.Close()
             refresh_grid()
+            ' The cart stays shut without a saved header; the next try takes the next free ID.
+            refresh_count()
+            Exit Sub
 
         End Try
-        ' The cart buttons open whether or not the order header was saved.
+        ' The cart buttons open once the order header is saved.
         btn_addcart.Enabled = True
         btn_confirm.Enabled = True
         btn_remove.Enabled = True
@@ -290,9 +296,8 @@ Public Class frm_makeorder1_elrivex
     Private Sub btn_remove_Click_1(sender As Object, e As EventArgs) Handles btn_remove.Click
         Dim promptvalue As MsgBoxResult
         promptvalue = MsgBox("Confirm to delete this item from list?", MsgBoxStyle.YesNo)
-        If promptvalue = MsgBoxResult.Yes Then
-            ' CurrentRow must be a committed cart line; the blank placeholder row cannot be
-            ' removed and throws here.
+        ' Only a committed cart line is removed; the blank placeholder row cannot be.
+        If promptvalue = MsgBoxResult.Yes AndAlso grd_orderlist.CurrentRow IsNot Nothing AndAlso Not grd_orderlist.CurrentRow.IsNewRow Then
             grd_orderlist.Rows.Remove(grd_orderlist.CurrentRow)
             refresh_price()
         Else

@@ -67,15 +67,18 @@ Public Class frm_makeorder_elrivex
         productadapter.SelectCommand.Parameters.AddWithValue("@id", ID)
         productadapter.Fill(dtproduct)
 
-        ' Expects at least one row for the ID; the fields are read from the first row, so an
-        ' unknown ID makes Rows(0) throw.
+        ' No product matches when the product table is empty; the fields then stay as they are.
+        If dtproduct.Rows.Count = 0 Then Exit Sub
         txt_productid.Text = dtproduct.Rows(0).Item("FLD_PRODUCT_ID")
         txt_name.Text = dtproduct.Rows(0).Item("FLD_PRODUCT_NAME")
         txt_price.Text = dtproduct.Rows(0).Item("FLD_PRICE")
         txt_company.Text = dtproduct.Rows(0).Item("FLD_COMPANY")
         txt_type.Text = dtproduct.Rows(0).Item("FLD_TYPE")
         txt_warranty.Text = dtproduct.Rows(0).Item("FLD_WARRANTYLENGTH")
+        ' A newly picked product's line total follows the quantity already set.
+        txt_total.Text = num * txt_price.Text
 
+        pic_product.BackgroundImage?.Dispose()
         Try
             pic_product.BackgroundImage = Image.FromFile("pictures/" & txt_productid.Text & ".jpg")
         Catch ex As Exception
@@ -115,14 +118,16 @@ Public Class frm_makeorder_elrivex
         Dim countadapter As OleDbDataAdapter
 
         Dim count As Integer = 1
-        sqlstr = "SELECT COUNT (FLD_ORDER_ID) As count_id FROM TBL_ORDER_ELRIVEX"
+        sqlstr = "SELECT FLD_ORDER_ID FROM TBL_ORDER_ELRIVEX"
 
         dtcount = New DataTable
         countadapter = New OleDbDataAdapter(sqlstr, myconnection)
         countadapter.Fill(dtcount)
-        ' The next order ID is the number of existing orders plus one, padded to at least two
-        ' digits: 4 orders give "F05", 99 give "F100".
-        count += dtcount.Rows(0).Item("count_id")
+        ' The next order ID is one above the highest number among the stored IDs, padded to at
+        ' least two digits: "F04" gives "F05", "F99" gives "F100".
+        For Each row As DataRow In dtcount.Rows
+            count = Math.Max(count, Val(Mid(row("FLD_ORDER_ID"), 2)) + 1)
+        Next
         txt_orderid.Text = "F" & count.ToString("00")
 
     End Sub
@@ -173,10 +178,13 @@ Public Class frm_makeorder_elrivex
 
             mytrans.Rollback()
             myconnection2.Close()
+            ' The cart stays shut without a saved header; the next try takes the next free ID.
+            refresh_count()
+            Exit Sub
 
         End Try
 
-        ' These run whether the header insert committed or rolled back.
+        ' These run once the header insert has committed.
         btn_addcart.Enabled = True
         btn_confirm.Enabled = True
         btn_remove.Enabled = True
@@ -200,7 +208,8 @@ Public Class frm_makeorder_elrivex
 
         removeproduct = MsgBox("Confirm to delete this item from list?", MsgBoxStyle.YesNo)
 
-        If removeproduct = MsgBoxResult.Yes Then
+        ' Only a committed cart line is removed; the blank placeholder row cannot be.
+        If removeproduct = MsgBoxResult.Yes AndAlso grd_order.CurrentRow IsNot Nothing AndAlso Not grd_order.CurrentRow.IsNewRow Then
             grd_order.Rows.Remove(grd_order.CurrentRow)
         End If
 
@@ -217,10 +226,12 @@ Public Class frm_makeorder_elrivex
         ' confirm.
         Try
             For i As Integer = 0 To grd_order.RowCount - 1
+                ' The grid's blank placeholder row holds no line and is not saved.
+                If grd_order.Rows(i).IsNewRow Then Continue For
                 Dim orderid As String = grd_order(0, i).Value
                 Dim productid As String = grd_order(1, i).Value
                 Dim quantity As String = grd_order(2, i).Value
-                Dim price As Integer = grd_order(3, i).Value
+                Dim price As Double = grd_order(3, i).Value
 
                 Dim strsql2 As String = "INSERT INTO TBL_ORDERDETAILS_ELRIVEX (FLD_ORDER_ID, FLD_PRODUCT_ID, FLD_QUANTITY, FLD_PRICE) VALUES (?, ?, ?, ?)"
 

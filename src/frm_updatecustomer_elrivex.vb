@@ -47,10 +47,10 @@ Public Class frm_updatecustomer_elrivex
         ' COLUMNS 0 TO 3 FOLLOW THE TABLE ORDER FROM SELECT *, READ AS ID, NAME, GENDER, PHONE.
         current_code = grd_customer.Item(0, current_row).Value
         txt_id.Text = current_code
-        txt_name.Text = grd_customer.Item(1, current_row).Value
+        txt_name.Text = Convert.ToString(grd_customer.Item(1, current_row).Value)
 
-        txt_gender.Text = grd_customer.Item(2, current_row).Value
-        txt_hp.Text = grd_customer.Item(3, current_row).Value
+        txt_gender.Text = Convert.ToString(grd_customer.Item(2, current_row).Value)
+        txt_hp.Text = Convert.ToString(grd_customer.Item(3, current_row).Value)
     End Sub
 
     Private Sub grd_customer_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles grd_customer.CellClick

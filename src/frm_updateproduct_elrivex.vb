@@ -32,12 +32,12 @@ Public Class frm_updateproduct_elrivex
         ' STOCK, WARRANTY.
         current_code = grd_product.Item(0, current_row).Value
         txt_id.Text = current_code
-        txt_name.Text = grd_product.Item(1, current_row).Value
-        txt_price.Text = grd_product.Item(2, current_row).Value
-        txt_company.Text = grd_product.Item(3, current_row).Value
-        txt_type.Text = grd_product.Item(4, current_row).Value
-        txt_stock.Text = grd_product.Item(5, current_row).Value
-        txt_warranty.Text = grd_product.Item(6, current_row).Value
+        txt_name.Text = Convert.ToString(grd_product.Item(1, current_row).Value)
+        txt_price.Text = Convert.ToString(grd_product.Item(2, current_row).Value)
+        txt_company.Text = Convert.ToString(grd_product.Item(3, current_row).Value)
+        txt_type.Text = Convert.ToString(grd_product.Item(4, current_row).Value)
+        txt_stock.Text = Convert.ToString(grd_product.Item(5, current_row).Value)
+        txt_warranty.Text = Convert.ToString(grd_product.Item(6, current_row).Value)
     End Sub
 
     Private Sub grd_product_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles grd_product.CellClick

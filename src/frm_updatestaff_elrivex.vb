@@ -23,8 +23,8 @@ Public Class frm_updatestaff_elrivex
 
         'shows code
         txt_id.Text = current_code
-        txt_name.Text = grd_staff.Item(1, cellindex).Value
-        txt_hp.Text = grd_staff.Item(2, cellindex).Value
+        txt_name.Text = Convert.ToString(grd_staff.Item(1, cellindex).Value)
+        txt_hp.Text = Convert.ToString(grd_staff.Item(2, cellindex).Value)
     End Sub
 
     Private Sub frm_updatestaff_elrivex_Load(sender As Object, e As EventArgs) Handles MyBase.Load

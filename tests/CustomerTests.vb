@@ -42,8 +42,12 @@ Public Class CustomerTests
     <Fact>
     Sub UpdateSavesTheClickedRowAndDeleteAsksFirst()
         Ui.Run(Sub()
+                   run_sql_command("INSERT INTO TBL_CUSTOMER_ELRIVEX (FLD_CUSTOMER_ID) VALUES ('C004')")
                    Ui.Menu().btn_updatecustomer.PerformClick()
                    Dim screen = Ui.Shown(Of frm_updatecustomer_elrivex)()
+                   ' A ROW WITH EMPTY FIELDS FILLS EMPTY BOXES.
+                   Ui.ClickCell(screen.grd_customer, 1, 3)
+                   Assert.Equal("C004", screen.txt_id.Text & screen.txt_name.Text & screen.txt_gender.Text & screen.txt_hp.Text)
                    Ui.ClickCell(screen.grd_customer, 1, 1)
                    Assert.Equal("C002", screen.txt_id.Text)
                    Assert.Equal("013-2468101", screen.txt_hp.Text)
@@ -60,11 +64,11 @@ Public Class CustomerTests
                    Ui.ClickCell(screen.grd_customer, 0, 2)
                    Ui.Reply("No")
                    screen.btn_delete.PerformClick()
-                   Assert.Equal(3, Ui.Query("SELECT * FROM TBL_CUSTOMER_ELRIVEX").Rows.Count)
+                   Assert.Equal(4, Ui.Query("SELECT * FROM TBL_CUSTOMER_ELRIVEX").Rows.Count)
                    Ui.Reply("Yes")
                    screen.btn_delete.PerformClick()
-                   Assert.Equal({"C001", "C002"}, Ui.Column(screen.grd_customer, 0))
-                   Assert.Equal(2, Ui.Query("SELECT * FROM TBL_CUSTOMER_ELRIVEX").Rows.Count)
+                   Assert.Equal({"C001", "C002", "C004"}, Ui.Column(screen.grd_customer, 0))
+                   Assert.Equal(3, Ui.Query("SELECT * FROM TBL_CUSTOMER_ELRIVEX").Rows.Count)
                End Sub)
     End Sub
 End Class

@@ -20,8 +20,7 @@ Public Class ProductTests
                    Ui.Photo(picked, 12)
                    Ui.Menu().btn_insertproduct.PerformClick()
                    Dim screen = Ui.Shown(Of frm_insertproduct_elrivex)()
-                   ' THE SCREEN SHOWS THE HIGHEST STORED ID, THEN PROPOSES THE NEXT.
-                   Assert.Equal({"P103"}, Ui.Said)
+                   ' THE SCREEN PROPOSES THE ID AFTER THE HIGHEST STORED ONE.
                    Assert.Equal("P104", screen.txt_id.Text)
                    Ui.PickFile(screen.OpenFileDialog1, picked)
                    screen.btn_picture.PerformClick()
@@ -41,6 +40,15 @@ Public Class ProductTests
                    Assert.Equal("", screen.txt_name.Text & screen.txt_price.Text & screen.txt_stock.Text)
                    Assert.EndsWith("nophoto.jpg", screen.txt_picture.Text)
                    Assert.Contains("P104", Ui.Column(screen.grd_product, 0))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub InsertProposesTheFirstIdWhenNoProductIsStored()
+        Ui.Run(Sub()
+                   run_sql_command("DELETE FROM TBL_PRODUCT_ELRIVEX")
+                   Ui.Menu().btn_insertproduct.PerformClick()
+                   Assert.Equal("P101", Ui.Shown(Of frm_insertproduct_elrivex)().txt_id.Text)
                End Sub)
     End Sub
 
@@ -65,8 +73,12 @@ Public Class ProductTests
     <Fact>
     Sub UpdateSavesTheClickedRowAndDeleteAsksFirst()
         Ui.Run(Sub()
+                   run_sql_command("INSERT INTO TBL_PRODUCT_ELRIVEX (FLD_PRODUCT_ID) VALUES ('P104')")
                    Ui.Menu().btn_updateproduct.PerformClick()
                    Dim screen = Ui.Shown(Of frm_updateproduct_elrivex)()
+                   ' A ROW WITH EMPTY FIELDS FILLS EMPTY BOXES.
+                   Ui.ClickCell(screen.grd_product, 1, 3)
+                   Assert.Equal("P104", screen.txt_id.Text & screen.txt_name.Text & screen.txt_price.Text & screen.txt_warranty.Text)
                    Ui.ClickCell(screen.grd_product, 3, 1)
                    Assert.Equal({"P102", "Velvet Dining Chair", "320.5", "Royal Seats", "Chair", "40", "12"},
                                 {screen.txt_id.Text, screen.txt_name.Text, screen.txt_price.Text, screen.txt_company.Text, screen.txt_type.Text, screen.txt_stock.Text, screen.txt_warranty.Text})
@@ -89,10 +101,10 @@ Public Class ProductTests
                    Ui.ClickCell(screen.grd_product, 0, 2)
                    Ui.Reply("No")
                    screen.btn_delete.PerformClick()
-                   Assert.Equal(3, Ui.Query("SELECT * FROM TBL_PRODUCT_ELRIVEX").Rows.Count)
+                   Assert.Equal(4, Ui.Query("SELECT * FROM TBL_PRODUCT_ELRIVEX").Rows.Count)
                    Ui.Reply("Yes")
                    screen.btn_delete.PerformClick()
-                   Assert.Equal({"P101", "P102"}, Ui.Column(screen.grd_product, 0))
+                   Assert.Equal({"P101", "P102", "P104"}, Ui.Column(screen.grd_product, 0))
                    screen.Button1.PerformClick()
                    Assert.False(screen.Visible)
                End Sub)

@@ -38,8 +38,12 @@ Public Class StaffTests
     <Fact>
     Sub UpdateSavesTheClickedRowAndDeleteAsksFirst()
         Ui.Run(Sub()
+                   run_sql_command("INSERT INTO TBL_STAFF_ELRIVEX (FLD_STAFF_ID) VALUES ('S003')")
                    Ui.Menu().btn_updatestaff.PerformClick()
                    Dim screen = Ui.Shown(Of frm_updatestaff_elrivex)()
+                   ' A ROW WITH EMPTY FIELDS FILLS EMPTY BOXES.
+                   Ui.ClickCell(screen.grd_staff, 1, 2)
+                   Assert.Equal("S003", screen.txt_id.Text & screen.txt_name.Text & screen.txt_hp.Text)
                    Ui.ClickCell(screen.grd_staff, 2, 1)
                    Assert.Equal("S002", screen.txt_id.Text)
                    Assert.Equal("Mei Ling Tan", screen.txt_name.Text)
@@ -52,10 +56,10 @@ Public Class StaffTests
                    Ui.ClickCell(screen.grd_staff, 0, 0)
                    Ui.Reply("No")
                    screen.btn_delete.PerformClick()
-                   Assert.Equal(2, Ui.Query("SELECT * FROM TBL_STAFF_ELRIVEX").Rows.Count)
+                   Assert.Equal(3, Ui.Query("SELECT * FROM TBL_STAFF_ELRIVEX").Rows.Count)
                    Ui.Reply("Yes")
                    screen.btn_delete.PerformClick()
-                   Assert.Equal({"S002"}, Ui.Column(screen.grd_staff, 0))
+                   Assert.Equal({"S002", "S003"}, Ui.Column(screen.grd_staff, 0))
                End Sub)
     End Sub
 End Class
