@@ -24,7 +24,7 @@ Public Class frm_customer_elrivex
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btn_mainmenu_Click(sender As Object, e As EventArgs) Handles btn_mainmenu.Click
         frm_mainmenu_elrivex.Show()
         ' LOAD RUNS ONLY ON FIRST SHOW, SO THE LIST IS NOT RELOADED IF THIS HIDDEN INSTANCE IS
         ' SHOWN AGAIN.

@@ -33,7 +33,7 @@ Partial Class frm_insertcustomer_elrivex
         Me.lbl_hp = New System.Windows.Forms.Label()
         Me.btn_insert = New System.Windows.Forms.Button()
         Me.lbl_customer = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btn_mainmenu = New System.Windows.Forms.Button()
         CType(Me.grd_customer, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -143,16 +143,16 @@ Partial Class frm_insertcustomer_elrivex
         Me.lbl_customer.TabIndex = 12
         Me.lbl_customer.Text = "INSERT CUSTOMER"
         '
-        'Button1
+        'btn_mainmenu
         '
-        Me.Button1.BackColor = System.Drawing.Color.SteelBlue
-        Me.Button1.ForeColor = System.Drawing.SystemColors.ControlLightLight
-        Me.Button1.Location = New System.Drawing.Point(499, 329)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(94, 32)
-        Me.Button1.TabIndex = 13
-        Me.Button1.Text = "MAIN MENU"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.btn_mainmenu.BackColor = System.Drawing.Color.SteelBlue
+        Me.btn_mainmenu.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.btn_mainmenu.Location = New System.Drawing.Point(499, 329)
+        Me.btn_mainmenu.Name = "btn_mainmenu"
+        Me.btn_mainmenu.Size = New System.Drawing.Size(94, 32)
+        Me.btn_mainmenu.TabIndex = 13
+        Me.btn_mainmenu.Text = "MAIN MENU"
+        Me.btn_mainmenu.UseVisualStyleBackColor = False
         '
         'frm_insertcustomer_elrivex
         '
@@ -161,7 +161,7 @@ Partial Class frm_insertcustomer_elrivex
         Me.BackgroundImage = Global.EmpireDiningShop_ELRIVEX.My.Resources.Resources.luxury_background_with_golden_abstract_shapes_23_2148258291
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(715, 395)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btn_mainmenu)
         Me.Controls.Add(Me.lbl_customer)
         Me.Controls.Add(Me.btn_insert)
         Me.Controls.Add(Me.lbl_hp)
@@ -192,5 +192,5 @@ Partial Class frm_insertcustomer_elrivex
     Friend WithEvents lbl_hp As Label
     Friend WithEvents btn_insert As Button
     Friend WithEvents lbl_customer As Label
-    Friend WithEvents Button1 As Button
+    Friend WithEvents btn_mainmenu As Button
 End Class

@@ -65,7 +65,7 @@ Public Class frm_insertcustomer_elrivex
         End Try
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btn_mainmenu_Click(sender As Object, e As EventArgs) Handles btn_mainmenu.Click
         '   BUTTON LINKED TO MAINMENU FORM
         frm_mainmenu_elrivex.Show()
         ' HIDE KEEPS THIS INSTANCE, AND LOAD DOES NOT RUN AGAIN WHEN IT IS SHOWN AGAIN.

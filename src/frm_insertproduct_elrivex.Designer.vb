@@ -44,7 +44,7 @@ Partial Class frm_insertproduct_elrivex
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btn_mainmenu = New System.Windows.Forms.Button()
         Me.lbl_customer = New System.Windows.Forms.Label()
         CType(Me.grd_product, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pic_product, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -254,16 +254,16 @@ Partial Class frm_insertproduct_elrivex
         Me.Label9.TabIndex = 21
         Me.Label9.Text = "MONTH(S)"
         '
-        'Button1
+        'btn_mainmenu
         '
-        Me.Button1.BackColor = System.Drawing.Color.SteelBlue
-        Me.Button1.ForeColor = System.Drawing.SystemColors.ControlLightLight
-        Me.Button1.Location = New System.Drawing.Point(552, 385)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(94, 32)
-        Me.Button1.TabIndex = 23
-        Me.Button1.Text = "MAIN MENU"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.btn_mainmenu.BackColor = System.Drawing.Color.SteelBlue
+        Me.btn_mainmenu.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.btn_mainmenu.Location = New System.Drawing.Point(552, 385)
+        Me.btn_mainmenu.Name = "btn_mainmenu"
+        Me.btn_mainmenu.Size = New System.Drawing.Size(94, 32)
+        Me.btn_mainmenu.TabIndex = 23
+        Me.btn_mainmenu.Text = "MAIN MENU"
+        Me.btn_mainmenu.UseVisualStyleBackColor = False
         '
         'lbl_customer
         '
@@ -285,7 +285,7 @@ Partial Class frm_insertproduct_elrivex
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(800, 450)
         Me.Controls.Add(Me.lbl_customer)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btn_mainmenu)
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.Label7)
@@ -338,6 +338,6 @@ Partial Class frm_insertproduct_elrivex
     Friend WithEvents Label7 As Label
     Friend WithEvents Label8 As Label
     Friend WithEvents Label9 As Label
-    Friend WithEvents Button1 As Button
+    Friend WithEvents btn_mainmenu As Button
     Friend WithEvents lbl_customer As Label
 End Class

@@ -31,7 +31,7 @@ Partial Class frm_insertstaff_elrivex
         Me.lbl_hp = New System.Windows.Forms.Label()
         Me.btn_insert = New System.Windows.Forms.Button()
         Me.lbl_staff = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btn_mainmenu = New System.Windows.Forms.Button()
         CType(Me.grd_staff, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -123,16 +123,16 @@ Partial Class frm_insertstaff_elrivex
         Me.lbl_staff.TabIndex = 8
         Me.lbl_staff.Text = "INSERT STAFF"
         '
-        'Button1
+        'btn_mainmenu
         '
-        Me.Button1.BackColor = System.Drawing.Color.SteelBlue
-        Me.Button1.ForeColor = System.Drawing.SystemColors.ControlLightLight
-        Me.Button1.Location = New System.Drawing.Point(363, 323)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(94, 32)
-        Me.Button1.TabIndex = 9
-        Me.Button1.Text = "MAIN MENU"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.btn_mainmenu.BackColor = System.Drawing.Color.SteelBlue
+        Me.btn_mainmenu.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.btn_mainmenu.Location = New System.Drawing.Point(363, 323)
+        Me.btn_mainmenu.Name = "btn_mainmenu"
+        Me.btn_mainmenu.Size = New System.Drawing.Size(94, 32)
+        Me.btn_mainmenu.TabIndex = 9
+        Me.btn_mainmenu.Text = "MAIN MENU"
+        Me.btn_mainmenu.UseVisualStyleBackColor = False
         '
         'frm_insertstaff_elrivex
         '
@@ -141,7 +141,7 @@ Partial Class frm_insertstaff_elrivex
         Me.BackgroundImage = My.Resources.Resources.luxury_background_with_golden_abstract_shapes_23_2148258291
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(591, 384)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btn_mainmenu)
         Me.Controls.Add(Me.lbl_staff)
         Me.Controls.Add(Me.btn_insert)
         Me.Controls.Add(Me.lbl_hp)
@@ -168,5 +168,5 @@ Partial Class frm_insertstaff_elrivex
     Friend WithEvents lbl_hp As Label
     Friend WithEvents btn_insert As Button
     Friend WithEvents lbl_staff As Label
-    Friend WithEvents Button1 As Button
+    Friend WithEvents btn_mainmenu As Button
 End Class

@@ -51,7 +51,7 @@ Public Class frm_insertstaff_elrivex
         End Try
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btn_mainmenu_Click(sender As Object, e As EventArgs) Handles btn_mainmenu.Click
         frm_mainmenu_elrivex.Show()
         Me.Hide()
     End Sub

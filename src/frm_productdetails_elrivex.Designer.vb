@@ -24,7 +24,7 @@ Partial Class frm_productdetails_elrivex
     Private Sub InitializeComponent()
         Me.lbl_product = New System.Windows.Forms.Label()
         Me.grd_product = New System.Windows.Forms.DataGridView()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btn_mainmenu = New System.Windows.Forms.Button()
         CType(Me.grd_product, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -51,16 +51,16 @@ Partial Class frm_productdetails_elrivex
         Me.grd_product.Size = New System.Drawing.Size(590, 114)
         Me.grd_product.TabIndex = 1
         '
-        'Button1
+        'btn_mainmenu
         '
-        Me.Button1.BackColor = System.Drawing.Color.SteelBlue
-        Me.Button1.ForeColor = System.Drawing.SystemColors.ControlLightLight
-        Me.Button1.Location = New System.Drawing.Point(592, 333)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(94, 32)
-        Me.Button1.TabIndex = 10
-        Me.Button1.Text = "MAIN MENU"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.btn_mainmenu.BackColor = System.Drawing.Color.SteelBlue
+        Me.btn_mainmenu.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.btn_mainmenu.Location = New System.Drawing.Point(592, 333)
+        Me.btn_mainmenu.Name = "btn_mainmenu"
+        Me.btn_mainmenu.Size = New System.Drawing.Size(94, 32)
+        Me.btn_mainmenu.TabIndex = 10
+        Me.btn_mainmenu.Text = "MAIN MENU"
+        Me.btn_mainmenu.UseVisualStyleBackColor = False
         '
         'frm_productdetails_elrivex
         '
@@ -70,7 +70,7 @@ Partial Class frm_productdetails_elrivex
         Me.BackgroundImage = Global.EmpireDiningShop_ELRIVEX.My.Resources.Resources.luxury_background_with_golden_abstract_shapes_23_2148258291
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(715, 395)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btn_mainmenu)
         Me.Controls.Add(Me.grd_product)
         Me.Controls.Add(Me.lbl_product)
         Me.Name = "frm_productdetails_elrivex"
@@ -83,5 +83,5 @@ Partial Class frm_productdetails_elrivex
 
     Friend WithEvents lbl_product As Label
     Friend WithEvents grd_product As DataGridView
-    Friend WithEvents Button1 As Button
+    Friend WithEvents btn_mainmenu As Button
 End Class

@@ -5,7 +5,7 @@ Public Class frm_productdetails_elrivex
         grd_product.DataSource = run_sql_query("SELECT * FROM TBL_PRODUCT_ELRIVEX ORDER BY FLD_PRODUCT_ID")
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btn_mainmenu_Click(sender As Object, e As EventArgs) Handles btn_mainmenu.Click
         frm_mainmenu_elrivex.Show()
         Me.Hide()
     End Sub

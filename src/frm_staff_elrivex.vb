@@ -5,7 +5,7 @@ Public Class frm_staff_elrivex
         grd_staff.DataSource = run_sql_query("SELECT * FROM TBL_STAFF_ELRIVEX ORDER BY FLD_STAFF_ID")
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btn_mainmenu_Click(sender As Object, e As EventArgs) Handles btn_mainmenu.Click
         frm_mainmenu_elrivex.Show()
         Me.Hide()
     End Sub

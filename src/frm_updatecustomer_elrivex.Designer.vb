@@ -34,7 +34,7 @@ Partial Class frm_updatecustomer_elrivex
         Me.lbl_name = New System.Windows.Forms.Label()
         Me.lbl_id = New System.Windows.Forms.Label()
         Me.lbl_customer = New System.Windows.Forms.Label()
-        Me.btn_insert = New System.Windows.Forms.Button()
+        Me.btn_mainmenu = New System.Windows.Forms.Button()
         CType(Me.grd_customer, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -155,16 +155,16 @@ Partial Class frm_updatecustomer_elrivex
         Me.lbl_customer.TabIndex = 13
         Me.lbl_customer.Text = "UPDATE CUSTOMER"
         '
-        'btn_insert
+        'btn_mainmenu
         '
-        Me.btn_insert.BackColor = System.Drawing.Color.SteelBlue
-        Me.btn_insert.ForeColor = System.Drawing.SystemColors.ControlLightLight
-        Me.btn_insert.Location = New System.Drawing.Point(387, 329)
-        Me.btn_insert.Name = "btn_insert"
-        Me.btn_insert.Size = New System.Drawing.Size(94, 30)
-        Me.btn_insert.TabIndex = 14
-        Me.btn_insert.Text = "MAIN MENU"
-        Me.btn_insert.UseVisualStyleBackColor = False
+        Me.btn_mainmenu.BackColor = System.Drawing.Color.SteelBlue
+        Me.btn_mainmenu.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.btn_mainmenu.Location = New System.Drawing.Point(387, 329)
+        Me.btn_mainmenu.Name = "btn_mainmenu"
+        Me.btn_mainmenu.Size = New System.Drawing.Size(94, 30)
+        Me.btn_mainmenu.TabIndex = 14
+        Me.btn_mainmenu.Text = "MAIN MENU"
+        Me.btn_mainmenu.UseVisualStyleBackColor = False
         '
         'frm_updatecustomer_elrivex
         '
@@ -173,7 +173,7 @@ Partial Class frm_updatecustomer_elrivex
         Me.BackgroundImage = Global.EmpireDiningShop_ELRIVEX.My.Resources.Resources.luxury_background_with_golden_abstract_shapes_23_2148258291
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(715, 395)
-        Me.Controls.Add(Me.btn_insert)
+        Me.Controls.Add(Me.btn_mainmenu)
         Me.Controls.Add(Me.lbl_customer)
         Me.Controls.Add(Me.lbl_hp)
         Me.Controls.Add(Me.lbl_gender)
@@ -206,5 +206,5 @@ Partial Class frm_updatecustomer_elrivex
     Friend WithEvents lbl_name As Label
     Friend WithEvents lbl_id As Label
     Friend WithEvents lbl_customer As Label
-    Friend WithEvents btn_insert As Button
+    Friend WithEvents btn_mainmenu As Button
 End Class

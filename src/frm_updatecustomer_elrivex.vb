@@ -93,7 +93,7 @@ Public Class frm_updatecustomer_elrivex
 
     End Sub
 
-    Private Sub btn_insert_Click(sender As Object, e As EventArgs) Handles btn_insert.Click
+    Private Sub btn_mainmenu_Click(sender As Object, e As EventArgs) Handles btn_mainmenu.Click
         frm_mainmenu_elrivex.Show()
         ' HIDE KEEPS THIS FORM INSTANCE ALIVE FOR REUSE.
         Me.Hide()

@@ -39,7 +39,7 @@ Partial Class frm_updateproduct_elrivex
         Me.lbl_warranty = New System.Windows.Forms.Label()
         Me.btn_update = New System.Windows.Forms.Button()
         Me.btn_delete = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btn_mainmenu = New System.Windows.Forms.Button()
         Me.lbl_product = New System.Windows.Forms.Label()
         CType(Me.grd_product, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -127,16 +127,16 @@ Partial Class frm_updateproduct_elrivex
         Me.btn_delete.Text = "DELETE"
         Me.btn_delete.UseVisualStyleBackColor = False
         '
-        'Button1
+        'btn_mainmenu
         '
-        Me.Button1.BackColor = System.Drawing.Color.SteelBlue
-        Me.Button1.ForeColor = System.Drawing.SystemColors.ControlLightLight
-        Me.Button1.Location = New System.Drawing.Point(453, 385)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(94, 32)
-        Me.Button1.TabIndex = 10
-        Me.Button1.Text = "MAIN MENU"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.btn_mainmenu.BackColor = System.Drawing.Color.SteelBlue
+        Me.btn_mainmenu.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.btn_mainmenu.Location = New System.Drawing.Point(453, 385)
+        Me.btn_mainmenu.Name = "btn_mainmenu"
+        Me.btn_mainmenu.Size = New System.Drawing.Size(94, 32)
+        Me.btn_mainmenu.TabIndex = 10
+        Me.btn_mainmenu.Text = "MAIN MENU"
+        Me.btn_mainmenu.UseVisualStyleBackColor = False
         '
         'lbl_id
         '
@@ -235,7 +235,7 @@ Partial Class frm_updateproduct_elrivex
         Me.Controls.Add(Me.lbl_price)
         Me.Controls.Add(Me.lbl_name)
         Me.Controls.Add(Me.lbl_id)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btn_mainmenu)
         Me.Controls.Add(Me.btn_delete)
         Me.Controls.Add(Me.btn_update)
         Me.Controls.Add(Me.txt_warranty)
@@ -264,7 +264,7 @@ Partial Class frm_updateproduct_elrivex
     Friend WithEvents txt_warranty As TextBox
     Friend WithEvents btn_update As Button
     Friend WithEvents btn_delete As Button
-    Friend WithEvents Button1 As Button
+    Friend WithEvents btn_mainmenu As Button
     Friend WithEvents lbl_id As Label
     Friend WithEvents lbl_name As Label
     Friend WithEvents lbl_price As Label

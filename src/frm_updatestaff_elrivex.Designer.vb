@@ -31,7 +31,7 @@ Partial Class frm_updatestaff_elrivex
         Me.lbl_hp = New System.Windows.Forms.Label()
         Me.lbl_name = New System.Windows.Forms.Label()
         Me.lbl_id = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btn_mainmenu = New System.Windows.Forms.Button()
         Me.lbl_staff = New System.Windows.Forms.Label()
         CType(Me.grd_staff, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -124,16 +124,16 @@ Partial Class frm_updatestaff_elrivex
         Me.lbl_id.TabIndex = 7
         Me.lbl_id.Text = "STAFF ID"
         '
-        'Button1
+        'btn_mainmenu
         '
-        Me.Button1.BackColor = System.Drawing.Color.SteelBlue
-        Me.Button1.ForeColor = System.Drawing.SystemColors.ControlLightLight
-        Me.Button1.Location = New System.Drawing.Point(263, 335)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(94, 31)
-        Me.Button1.TabIndex = 10
-        Me.Button1.Text = "MAIN MENU"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.btn_mainmenu.BackColor = System.Drawing.Color.SteelBlue
+        Me.btn_mainmenu.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.btn_mainmenu.Location = New System.Drawing.Point(263, 335)
+        Me.btn_mainmenu.Name = "btn_mainmenu"
+        Me.btn_mainmenu.Size = New System.Drawing.Size(94, 31)
+        Me.btn_mainmenu.TabIndex = 10
+        Me.btn_mainmenu.Text = "MAIN MENU"
+        Me.btn_mainmenu.UseVisualStyleBackColor = False
         '
         'lbl_staff
         '
@@ -155,7 +155,7 @@ Partial Class frm_updatestaff_elrivex
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(591, 384)
         Me.Controls.Add(Me.lbl_staff)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btn_mainmenu)
         Me.Controls.Add(Me.lbl_hp)
         Me.Controls.Add(Me.lbl_name)
         Me.Controls.Add(Me.lbl_id)
@@ -182,6 +182,6 @@ Partial Class frm_updatestaff_elrivex
     Friend WithEvents lbl_hp As Label
     Friend WithEvents lbl_name As Label
     Friend WithEvents lbl_id As Label
-    Friend WithEvents Button1 As Button
+    Friend WithEvents btn_mainmenu As Button
     Friend WithEvents lbl_staff As Label
 End Class

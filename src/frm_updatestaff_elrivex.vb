@@ -103,7 +103,7 @@ Public Class frm_updatestaff_elrivex
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btn_mainmenu_Click(sender As Object, e As EventArgs) Handles btn_mainmenu.Click
         'code to go back to the main menu
         frm_mainmenu_elrivex.Show()
         ' Hiding keeps this form instance alive for a later Show.

@@ -8,7 +8,7 @@ Public Class CustomerTests
                    Dim screen = Ui.Shown(Of frm_customer_elrivex)()
                    Assert.Equal({"C001", "C002", "C003"}, Ui.Column(screen.grd_customer, 0))
                    Assert.Equal("Daniel Lim", Ui.Column(screen.grd_customer, 1)(1))
-                   screen.Button1.PerformClick()
+                   screen.btn_mainmenu.PerformClick()
                    Assert.False(screen.Visible)
                    Assert.True(Ui.Menu().Visible)
                End Sub)

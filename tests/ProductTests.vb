@@ -8,7 +8,7 @@ Public Class ProductTests
                    Dim screen = Ui.Shown(Of frm_productdetails_elrivex)()
                    Assert.Equal({"P101", "P102", "P103"}, Ui.Column(screen.grd_product, 0))
                    Assert.Equal({"1250", "320.5", "2100"}, Ui.Column(screen.grd_product, 2))
-                   screen.Button1.PerformClick()
+                   screen.btn_mainmenu.PerformClick()
                    Assert.False(screen.Visible)
                End Sub)
     End Sub
@@ -105,7 +105,7 @@ Public Class ProductTests
                    Ui.Reply("Yes")
                    screen.btn_delete.PerformClick()
                    Assert.Equal({"P101", "P102", "P104"}, Ui.Column(screen.grd_product, 0))
-                   screen.Button1.PerformClick()
+                   screen.btn_mainmenu.PerformClick()
                    Assert.False(screen.Visible)
                End Sub)
     End Sub

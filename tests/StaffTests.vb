@@ -8,7 +8,7 @@ Public Class StaffTests
                    Dim screen = Ui.Shown(Of frm_staff_elrivex)()
                    Assert.Equal({"S001", "S002"}, Ui.Column(screen.grd_staff, 0))
                    Assert.Equal({"Hafiz Omar", "Mei Ling Tan"}, Ui.Column(screen.grd_staff, 1))
-                   screen.Button1.PerformClick()
+                   screen.btn_mainmenu.PerformClick()
                    Assert.False(screen.Visible)
                End Sub)
     End Sub
