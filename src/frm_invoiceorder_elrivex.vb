@@ -51,7 +51,7 @@ Public Class frm_invoiceorder_elrivex
     ''' A click refreshes the customer and staff fields for the ID in the box; a change of selection,
     ''' by mouse or keyboard, refreshes them below.
     ''' </summary>
-    Private Sub cmb_id_MouseClick(ByVal sender As Object, ByVal e As EventArgs) Handles cmb_id.Click
+    Private Sub cmb_id_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmb_id.Click
         refresh_text(cmb_id.Text)
     End Sub
 
