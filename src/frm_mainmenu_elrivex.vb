@@ -1,11 +1,9 @@
 Public Class frm_mainmenu_elrivex
     Private Sub frm_mainmenu_elrivex_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim d As String
         ' Load runs once per form instance. Showing this hidden menu again does not run it, so the
         ' date and greeting keep the values from the first load.
-        d = Date.Now
-        lbl_date.Text = d
-        lbl_welcome.Text = "Hello " & username & ""
+        lbl_date.Text = Date.Now
+        lbl_welcome.Text = "Hello " & username
     End Sub
 
     Private Sub btn_order_Click(sender As Object, e As EventArgs) Handles btn_order.Click
