@@ -6,7 +6,7 @@ Public Class frm_insertproduct_elrivex
 
     Private Sub frm_insertproduct_elrivex_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         grd_product.DataSource = run_sql_query("SELECT * FROM TBL_PRODUCT_ELRIVEX  ORDER BY FLD_PRODUCT_ID")
-        txt_id.Text = generate_matric()
+        txt_id.Text = generate_id()
         txt_picture.Text = defaultpicture
         pic_product.BackgroundImage = Image.FromFile(defaultpicture)
     End Sub
@@ -14,7 +14,7 @@ Public Class frm_insertproduct_elrivex
     ''' <summary>
     ''' Proposes the next product code from the highest stored one.
     ''' </summary>
-    Private Function generate_matric() As String
+    Private Function generate_id() As String
         Dim lastid, newid As String
 
         Dim maxid As Object = run_sql_query("SELECT MAX(FLD_PRODUCT_ID) AS LASTID FROM TBL_PRODUCT_ELRIVEX").Rows(0).Item("LASTID")
@@ -71,7 +71,7 @@ Public Class frm_insertproduct_elrivex
 
             grd_product.DataSource = run_sql_query("SELECT * FROM TBL_PRODUCT_ELRIVEX ORDER BY FLD_PRODUCT_ID")
 
-            txt_id.Text = generate_matric()
+            txt_id.Text = generate_id()
             txt_name.Text = ""
             txt_price.Text = ""
             txt_company.Text = ""

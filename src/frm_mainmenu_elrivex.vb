@@ -31,7 +31,7 @@ Public Class frm_mainmenu_elrivex
         End
     End Sub
 
-    Private Sub btn_staff_Click_1(sender As Object, e As EventArgs) Handles btn_staff.Click
+    Private Sub btn_staff_Click(sender As Object, e As EventArgs) Handles btn_staff.Click
         My.Forms.frm_staff_elrivex.Show()
         Me.Hide()
     End Sub

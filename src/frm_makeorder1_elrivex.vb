@@ -151,11 +151,11 @@ Public Class frm_makeorder1_elrivex
 
         ' CREATE DATATABLE & DATAADAPTER TO ALLOW MY CODE INTERACT WITH SQL DATABASE
         Dim mydatatable As New DataTable
-        Dim mydataadapater As New OleDbDataAdapter(mystring, myconnection)
-        mydataadapater.SelectCommand.Parameters.AddWithValue("@productid", If(productid, ""))
+        Dim mydataadapter As New OleDbDataAdapter(mystring, myconnection)
+        mydataadapter.SelectCommand.Parameters.AddWithValue("@productid", If(productid, ""))
 
         '  FILL DATATABLE WITH DATAADAPTER
-        mydataadapater.Fill(mydatatable)
+        mydataadapter.Fill(mydatatable)
         ' No product matches when the product table is empty; the fields then stay as they are.
         If mydatatable.Rows.Count = 0 Then Exit Sub
 
@@ -293,7 +293,7 @@ Public Class frm_makeorder1_elrivex
 
     End Sub
 
-    Private Sub btn_remove_Click_1(sender As Object, e As EventArgs) Handles btn_remove.Click
+    Private Sub btn_remove_Click(sender As Object, e As EventArgs) Handles btn_remove.Click
         Dim promptvalue As MsgBoxResult
         promptvalue = MsgBox("Confirm to delete this item from list?", MsgBoxStyle.YesNo)
         ' Only a committed cart line is removed; the blank placeholder row cannot be.

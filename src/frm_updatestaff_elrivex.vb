@@ -14,17 +14,17 @@ Public Class frm_updatestaff_elrivex
             Exit Sub
         End If
 
-        'code to declare the current code based on teh cellindex
-        Dim cellindex As Integer
-        cellindex = grd_staff.CurrentRow.Index
+        'code to declare the current code based on teh current_row
+        Dim current_row As Integer
+        current_row = grd_staff.CurrentRow.Index
         ' SELECT * fixes the column order, so column 0 must stay the staff ID, 1 the name and 2
         ' the phone number.
-        current_code = grd_staff.Item(0, cellindex).Value
+        current_code = grd_staff.Item(0, current_row).Value
 
         'shows code
         txt_id.Text = current_code
-        txt_name.Text = Convert.ToString(grd_staff.Item(1, cellindex).Value)
-        txt_hp.Text = Convert.ToString(grd_staff.Item(2, cellindex).Value)
+        txt_name.Text = Convert.ToString(grd_staff.Item(1, current_row).Value)
+        txt_hp.Text = Convert.ToString(grd_staff.Item(2, current_row).Value)
     End Sub
 
     Private Sub frm_updatestaff_elrivex_Load(sender As Object, e As EventArgs) Handles MyBase.Load
