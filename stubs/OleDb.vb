@@ -103,7 +103,21 @@ Namespace Global.System.Data.OleDb
         Public Function Fill(ByVal table As DataTable) As Integer
             Dim closed As Boolean = command.sqlite.Connection.State = ConnectionState.Closed
             If closed Then command.Connection.Open()
-            Fill = New SqliteDataAdapter(command.sqlite).Fill(table)
+            ' SQLITE TYPES A REAL COLUMN AS SINGLE; ACCESS HANDS ITS NUMBERS ON AS DOUBLE, SO THOSE
+            ' COLUMNS TAKE THE STORED VALUE AS A DOUBLE.
+            Using reader As SqliteDataReader = command.sqlite.ExecuteReader()
+                For i As Integer = 0 To reader.FieldCount - 1
+                    table.Columns.Add(reader.GetName(i), If(reader.GetFieldType(i) Is GetType(Single), GetType(Double), reader.GetFieldType(i)))
+                Next
+                While reader.Read()
+                    Dim row As DataRow = table.NewRow()
+                    For i As Integer = 0 To reader.FieldCount - 1
+                        If Not reader.IsDBNull(i) Then row(i) = If(table.Columns(i).DataType Is GetType(Double), reader.GetDouble(i), reader.GetValue(i))
+                    Next
+                    table.Rows.Add(row)
+                    Fill += 1
+                End While
+            End Using
             If closed Then command.Connection.Close()
         End Function
     End Class

@@ -128,6 +128,9 @@ Public Class OrderTests
                    run_sql_command("INSERT INTO TBL_ORDER_ELRIVEX VALUES ('H1000', 'C001', 'S002', '4/12/2026')")
                    run_sql_command("INSERT INTO TBL_ORDERDETAILS_ELRIVEX VALUES ('H100', 'P101', 2, 2500)")
                    run_sql_command("INSERT INTO TBL_ORDERDETAILS_ELRIVEX VALUES ('H1000', 'P103', 1, 2100)")
+                   run_sql_command("INSERT INTO TBL_ORDER_ELRIVEX VALUES ('H003', 'C002', 'S002', '5/12/2026')")
+                   run_sql_command("INSERT INTO TBL_ORDERDETAILS_ELRIVEX VALUES ('H003', 'P102', 2, 620)")
+                   run_sql_command("INSERT INTO TBL_ORDERDETAILS_ELRIVEX VALUES ('H003', 'P101', 3, 449.7)")
                    OpenOrder().btn_invoice.PerformClick()
                    Dim invoice = Ui.Shown(Of frm_invoiceorder_elrivex)()
                    Assert.Equal("H001", invoice.lbl_id.Text)
@@ -145,6 +148,10 @@ Public Class OrderTests
                    Assert.Equal({"H100", "C002", "S001"}, {invoice.lbl_id.Text, invoice.txt_custid.Text, invoice.txt_staff.Text})
                    Assert.Equal({"P101"}, Ui.Column(invoice.grd_order, 1))
                    Assert.Equal("RM 2500", invoice.lbl_total.Text)
+
+                   ' A PRICE WITH CENTS ADDS UP AS THE DOUBLE IT IS STORED AS.
+                   Ui.ClickItem(invoice.cmb_id, 4)
+                   Assert.Equal("RM 1069.7", invoice.lbl_total.Text)
                End Sub)
     End Sub
 End Class
